@@ -616,13 +616,13 @@ namespace WindowsApplication1 {
             this.Label5.TabIndex = 27;
             this.Label5.Text = "005";
             //TextBox5
-            this.TextBox5.DataBindings.Add(new System.Windows.Forms.Binding("Text", global::WindowsApplication1.My.MySettings.Default, "TextBox5", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged));
+            this.TextBox5.DataBindings.Add(new System.Windows.Forms.Binding("Text", global::My.MySettings.Default, "TextBox5", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged));
             this.TextBox5.Font = new System.Drawing.Font("MS UI Gothic", 11.25F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
             this.TextBox5.Location = new System.Drawing.Point(40, 120);
             this.TextBox5.Name = "TextBox5";
             this.TextBox5.Size = new System.Drawing.Size(346, 22);
             this.TextBox5.TabIndex = 26;
-            this.TextBox5.Text = global::WindowsApplication1.My.MySettings.Default.TextBox5;
+            this.TextBox5.Text = global::My.MySettings.Default.TextBox5;
             //Button12
             this.Button12.Font = new System.Drawing.Font("MS UI Gothic", 11.25F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
             this.Button12.Location = new System.Drawing.Point(457, 119);
@@ -648,13 +648,13 @@ namespace WindowsApplication1 {
             this.Label4.TabIndex = 23;
             this.Label4.Text = "004";
             //TextBox4
-            this.TextBox4.DataBindings.Add(new System.Windows.Forms.Binding("Text", global::WindowsApplication1.My.MySettings.Default, "TextBox4", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged));
+            this.TextBox4.DataBindings.Add(new System.Windows.Forms.Binding("Text", global::My.MySettings.Default, "TextBox4", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged));
             this.TextBox4.Font = new System.Drawing.Font("MS UI Gothic", 11.25F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
             this.TextBox4.Location = new System.Drawing.Point(40, 91);
             this.TextBox4.Name = "TextBox4";
             this.TextBox4.Size = new System.Drawing.Size(346, 22);
             this.TextBox4.TabIndex = 22;
-            this.TextBox4.Text = global::WindowsApplication1.My.MySettings.Default.TextBox4;
+            this.TextBox4.Text = global::My.MySettings.Default.TextBox4;
             //Button10
             this.Button10.Font = new System.Drawing.Font("MS UI Gothic", 11.25F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
             this.Button10.Location = new System.Drawing.Point(457, 90);
@@ -672,37 +672,37 @@ namespace WindowsApplication1 {
             this.Button3.Text = "Select";
             this.Button3.UseVisualStyleBackColor = true;
             //TextBox1
-            this.TextBox1.DataBindings.Add(new System.Windows.Forms.Binding("Text", global::WindowsApplication1.My.MySettings.Default, "TextBox1", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged));
+            this.TextBox1.DataBindings.Add(new System.Windows.Forms.Binding("Text", global::My.MySettings.Default, "TextBox1", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged));
             this.TextBox1.Font = new System.Drawing.Font("MS UI Gothic", 11.25F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
             this.TextBox1.Location = new System.Drawing.Point(40, 4);
             this.TextBox1.Name = "TextBox1";
             this.TextBox1.Size = new System.Drawing.Size(346, 22);
             this.TextBox1.TabIndex = 5;
-            this.TextBox1.Text = global::WindowsApplication1.My.MySettings.Default.TextBox1;
+            this.TextBox1.Text = global::My.MySettings.Default.TextBox1;
             //TextBox2
-            this.TextBox2.DataBindings.Add(new System.Windows.Forms.Binding("Text", global::WindowsApplication1.My.MySettings.Default, "TextBox2", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged));
+            this.TextBox2.DataBindings.Add(new System.Windows.Forms.Binding("Text", global::My.MySettings.Default, "TextBox2", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged));
             this.TextBox2.Font = new System.Drawing.Font("MS UI Gothic", 11.25F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
             this.TextBox2.Location = new System.Drawing.Point(40, 33);
             this.TextBox2.Name = "TextBox2";
             this.TextBox2.Size = new System.Drawing.Size(346, 22);
             this.TextBox2.TabIndex = 9;
-            this.TextBox2.Text = global::WindowsApplication1.My.MySettings.Default.TextBox2;
+            this.TextBox2.Text = global::My.MySettings.Default.TextBox2;
             //TextBox3
-            this.TextBox3.DataBindings.Add(new System.Windows.Forms.Binding("Text", global::WindowsApplication1.My.MySettings.Default, "TextBox3", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged));
+            this.TextBox3.DataBindings.Add(new System.Windows.Forms.Binding("Text", global::My.MySettings.Default, "TextBox3", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged));
             this.TextBox3.Font = new System.Drawing.Font("MS UI Gothic", 11.25F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
             this.TextBox3.Location = new System.Drawing.Point(40, 62);
             this.TextBox3.Name = "TextBox3";
             this.TextBox3.Size = new System.Drawing.Size(346, 22);
             this.TextBox3.TabIndex = 14;
-            this.TextBox3.Text = global::WindowsApplication1.My.MySettings.Default.TextBox3;
+            this.TextBox3.Text = global::My.MySettings.Default.TextBox3;
             //TextBox0
-            this.TextBox0.DataBindings.Add(new System.Windows.Forms.Binding("Text", global::WindowsApplication1.My.MySettings.Default, "TextBox0", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged));
+            this.TextBox0.DataBindings.Add(new System.Windows.Forms.Binding("Text", global::My.MySettings.Default, "TextBox0", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged));
             this.TextBox0.Font = new System.Drawing.Font("MS UI Gothic", 11.25F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
             this.TextBox0.Location = new System.Drawing.Point(9, 170);
             this.TextBox0.Name = "TextBox0";
             this.TextBox0.Size = new System.Drawing.Size(386, 22);
             this.TextBox0.TabIndex = 2;
-            this.TextBox0.Text = global::WindowsApplication1.My.MySettings.Default.TextBox0;
+            this.TextBox0.Text = global::My.MySettings.Default.TextBox0;
             //Form1
             this.AutoScaleDimensions = new System.Drawing.SizeF(6.0F, 12.0F);
             this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
