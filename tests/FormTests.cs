@@ -8,9 +8,18 @@ using Xunit;
 // The forms, Application.OpenForms, the settings and the current directory are shared.
 [assembly: CollectionBehavior(DisableTestParallelization = true)]
 
-public class FormTests
+public class FormTests : IDisposable
 {
-    internal static T Find<T>(Control root, Func<T, bool> match) where T : Control
+    readonly Timer dialogTimer = new Timer { Interval = 200 };
+
+    // Each test ends with no window open and no dialog handler pending, whether it passed or not.
+    public void Dispose()
+    {
+        dialogTimer.Dispose();
+        foreach (Form form in Application.OpenForms.Cast<Form>().ToList()) form.Close();
+    }
+
+    static T Find<T>(Control root, Func<T, bool> match) where T : Control
     {
         foreach (Control c in root.Controls)
         {
@@ -20,38 +29,43 @@ public class FormTests
         return null;
     }
 
-    internal static Form1 ShowForm()
+    static Form1 ShowForm()
     {
         Form1 form = new Form1();
         form.Show();
         return form;
     }
 
-    internal static void Click(Form1 form, string button)
+    static void Click(Form1 form, string button)
     {
         ((Button)form.Controls.Find(button, true)[0]).PerformClick();
     }
 
-    internal static string Box(Form1 form, string box)
+    static string Box(Form1 form, string box)
     {
         return form.Controls.Find(box, true)[0].Text;
     }
 
-    // Acts on the first window that is not Form1 (a dialog or message box) once the click opens it.
-    internal static void OnDialog(Action<Form> act)
+    static void Fill(Form1 form, params string[] solverAndSlots)
     {
-        Timer timer = new Timer { Interval = 200 };
-        timer.Tick += (sender, e) =>
+        for (int i = 0; i < solverAndSlots.Length; i++)
+            form.Controls.Find("TextBox" + i, true)[0].Text = solverAndSlots[i];
+    }
+
+    // Acts on the first window that is not Form1 (a dialog or message box) once the click opens it.
+    void OnDialog(Action<Form> act)
+    {
+        dialogTimer.Tick += (sender, e) =>
         {
             Form dialog = Application.OpenForms.Cast<Form>().FirstOrDefault(f => !(f is Form1));
             if (dialog == null) return;
-            timer.Stop();
+            dialogTimer.Stop();
             act(dialog);
         };
-        timer.Start();
+        dialogTimer.Start();
     }
 
-    internal static string TempFolder()
+    static string TempFolder()
     {
         string folder = Path.Combine(Path.GetTempPath(), "batch test " + Guid.NewGuid().ToString("N"));
         Directory.CreateDirectory(folder);
@@ -97,7 +111,6 @@ public class FormTests
 
         Assert.Equal(chosen, Box(form, box));
         Assert.Equal(chosen, My.MySettings.Default[box]);
-        form.Close();
     }
 
     [Fact]
@@ -110,6 +123,46 @@ public class FormTests
 
         Assert.Equal("", Box(form, "TextBox1"));
         Assert.Equal("", My.MySettings.Default.TextBox1);
-        form.Close();
+    }
+
+    // A deck with the given number of bulk data entries, beside a comment line the solver leaves out.
+    static string Deck(string folder, string job, int entries)
+    {
+        string deck = Path.Combine(folder, job + ".nas");
+        File.WriteAllText(deck, "SOL 101\nCEND\nBEGIN BULK\n$ grids\n"
+            + string.Concat(Enumerable.Range(1, entries).Select(i => "GRID," + i + ",,0.,0.,0.\n")) + "ENDDATA\n");
+        return deck;
+    }
+
+    static readonly string Solver = Path.GetFullPath(
+        Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/nastran.exe"));
+
+    [Fact]
+    public void AnalysisStartRunsEachFilledSlotThroughTheSolver()
+    {
+        string folder = TempFolder();
+        string first = Deck(folder, "first", 2), third = Deck(folder, "third", 3);
+        Form1 form = ShowForm();
+        Fill(form, Solver, first, "", third, "", "");
+        OnDialog(box => box.Close());
+
+        Click(form, "Button2");
+
+        // The expiry check closed the window; as the code stands, the runs still go ahead.
+        Assert.True(form.IsDisposed);
+        Assert.Contains("BULK DATA ENTRIES 2", File.ReadAllText(Path.Combine(folder, "first.f06")));
+        Assert.Contains("BULK DATA ENTRIES 3", File.ReadAllText(Path.Combine(folder, "third.f06")));
+        Assert.Equal(2, Directory.GetFiles(folder, "*.f06").Length);
+    }
+
+    [Fact]
+    public void AnalysisStartWithoutSolverPathFailsBeforeAnyRun()
+    {
+        string folder = TempFolder();
+        Form1 form = ShowForm();
+        Fill(form, "", Deck(folder, "only", 1), "", "", "", "");
+
+        Assert.Throws<ArgumentException>(() => Click(form, "Button2"));
+        Assert.Empty(Directory.GetFiles(folder, "*.f06"));
     }
 }
