@@ -36,20 +36,20 @@ public class FormTests : IDisposable
         return form;
     }
 
-    static void Click(Form1 form, string button)
+    static Control Named(Form1 form, string name)
     {
-        ((Button)form.Controls.Find(button, true)[0]).PerformClick();
+        return form.Controls.Find(name, true)[0];
     }
 
-    static string Box(Form1 form, string box)
+    static void Click(Form1 form, string button)
     {
-        return form.Controls.Find(box, true)[0].Text;
+        ((Button)Named(form, button)).PerformClick();
     }
 
     static void Fill(Form1 form, params string[] solverAndSlots)
     {
         for (int i = 0; i < solverAndSlots.Length; i++)
-            form.Controls.Find("TextBox" + i, true)[0].Text = solverAndSlots[i];
+            Named(form, "TextBox" + i).Text = solverAndSlots[i];
     }
 
     // Acts on the first window that is not Form1 (a dialog or message box) once the click opens it.
@@ -81,7 +81,7 @@ public class FormTests : IDisposable
         {
             Application.Idle -= idle;
             Form1 form = Application.OpenForms.OfType<Form1>().Single();
-            form.Controls.Find("TextBox2", true)[0].Text = path;
+            Named(form, "TextBox2").Text = path;
             form.Close();
         };
         Application.Idle += idle;
@@ -90,7 +90,7 @@ public class FormTests : IDisposable
 
         My.MySettings.Default.Reload();
         Assert.Equal(path, My.MySettings.Default.TextBox2);
-        Assert.Equal(path, Box(new Form1(), "TextBox2"));
+        Assert.Equal(path, Named(new Form1(), "TextBox2").Text);
     }
 
     [Theory]
@@ -109,7 +109,7 @@ public class FormTests : IDisposable
 
         Click(form, button);
 
-        Assert.Equal(chosen, Box(form, box));
+        Assert.Equal(chosen, Named(form, box).Text);
         Assert.Equal(chosen, My.MySettings.Default[box]);
     }
 
@@ -117,11 +117,11 @@ public class FormTests : IDisposable
     public void ResetEmptiesTheSlotAndItsSetting()
     {
         Form1 form = ShowForm();
-        form.Controls.Find("TextBox1", true)[0].Text = "/decks/dropped.nas";
+        Named(form, "TextBox1").Text = "/decks/dropped.nas";
 
         Click(form, "Button5");
 
-        Assert.Equal("", Box(form, "TextBox1"));
+        Assert.Equal("", Named(form, "TextBox1").Text);
         Assert.Equal("", My.MySettings.Default.TextBox1);
     }
 
