@@ -1,5 +1,7 @@
 using System;
+using System.Diagnostics;
 using System.IO;
+using System.Reflection;
 using System.Linq;
 using System.Windows.Forms;
 using WindowsApplication1;
@@ -164,5 +166,20 @@ public class FormTests : IDisposable
 
         Assert.Throws<ArgumentException>(() => Click(form, "Button2"));
         Assert.Empty(Directory.GetFiles(folder, "*.f06"));
+    }
+
+    [Fact]
+    public void StopKillsTheRunningSolver()
+    {
+        string solver = Path.Combine(TempFolder(), "nastran");
+        File.Copy("/bin/sleep", solver);
+        Process run = Process.Start(new ProcessStartInfo("/bin/chmod", "+x \"" + solver + "\"") { UseShellExecute = false });
+        run.WaitForExit();
+        run = Process.Start(new ProcessStartInfo(solver, "60") { UseShellExecute = false });
+
+        typeof(Form1).GetMethod("Button3_Click_1", BindingFlags.NonPublic | BindingFlags.Instance)
+            .Invoke(ShowForm(), new object[] { null, EventArgs.Empty });
+
+        Assert.True(run.WaitForExit(5000));
     }
 }

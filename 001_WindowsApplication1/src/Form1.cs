@@ -261,8 +261,8 @@ namespace WindowsApplication1
 
         private void Button3_Click_1(object sender, EventArgs e)
         {
-            Process p = Process.GetProcessById(Conversions.ToInteger("nastran"));
-            p.Kill();
+            foreach (Process p in Process.GetProcessesByName("nastran"))
+                p.Kill();
         }
     }
 }
