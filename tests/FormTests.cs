@@ -173,9 +173,7 @@ public class FormTests : IDisposable
     {
         string solver = Path.Combine(TempFolder(), "nastran");
         File.Copy("/bin/sleep", solver);
-        Process run = Process.Start(new ProcessStartInfo("/bin/chmod", "+x \"" + solver + "\"") { UseShellExecute = false });
-        run.WaitForExit();
-        run = Process.Start(new ProcessStartInfo(solver, "60") { UseShellExecute = false });
+        Process run = Process.Start(new ProcessStartInfo(solver, "60") { UseShellExecute = false });
 
         typeof(Form1).GetMethod("Button3_Click_1", BindingFlags.NonPublic | BindingFlags.Instance)
             .Invoke(ShowForm(), new object[] { null, EventArgs.Empty });
