@@ -1,8 +1,6 @@
 using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Diagnostics;
-using System.IO;
 using System.Windows.Forms;
 namespace WindowsApplication1
 {
