@@ -205,7 +205,7 @@ namespace WindowsApplication1
                 // GetFullPath turns a relative entry into an absolute one against the current
                 // directory. That directory is the one left behind by the previous slot's
                 // SetCurrentDirectory.
-                string exePath = System.IO.Path.GetFullPath(TextBox1.Text);
+                string deckPath = System.IO.Path.GetFullPath(TextBox1.Text);
                 // The folder comes from the solver path in TextBox0, not from the input file. An
                 // empty TextBox0 makes GetDirectoryName fail before anything is run.
                 string exeFolder = System.IO.Path.GetDirectoryName(TextBox0.Text);
@@ -215,7 +215,7 @@ namespace WindowsApplication1
                 // Wait is true with a timeout of -1, so Shell blocks until cmd exits. Runs stay
                 // strictly one after another, and the window does not respond meanwhile. The input
                 // path is wrapped in quotes so paths with spaces reach the solver as one argument.
-                Interaction.Shell(@"C:\Windows\system32\cmd.exe /c nastran """ + exePath + "\"", AppWinStyle.NormalFocus, true,-1);
+                Interaction.Shell(@"C:\Windows\system32\cmd.exe /c nastran """ + deckPath + "\"", AppWinStyle.NormalFocus, true,-1);
                 
             }
             // A fixed two-second pause sits between slots. It happens even when the slot before or
@@ -223,34 +223,34 @@ namespace WindowsApplication1
             System.Threading.Thread.Sleep(2000);
             if (TextBox2.Text != "")
             {
-                string exePath = System.IO.Path.GetFullPath(TextBox2.Text);
+                string deckPath = System.IO.Path.GetFullPath(TextBox2.Text);
                 string exeFolder = System.IO.Path.GetDirectoryName(TextBox0.Text);
                 System.IO.Directory.SetCurrentDirectory(exeFolder);
-                Interaction.Shell(@"C:\Windows\system32\cmd.exe /c nastran """ + exePath + "\"", AppWinStyle.NormalFocus, true, -1);
+                Interaction.Shell(@"C:\Windows\system32\cmd.exe /c nastran """ + deckPath + "\"", AppWinStyle.NormalFocus, true, -1);
             }
             System.Threading.Thread.Sleep(2000);
             if (TextBox3.Text != "")
             {
-                string exePath = System.IO.Path.GetFullPath(TextBox3.Text);
+                string deckPath = System.IO.Path.GetFullPath(TextBox3.Text);
                 string exeFolder = System.IO.Path.GetDirectoryName(TextBox0.Text);
                 System.IO.Directory.SetCurrentDirectory(exeFolder);
-                Interaction.Shell(@"C:\Windows\system32\cmd.exe /c nastran """ + exePath + "\"", AppWinStyle.NormalFocus, true,-1);
+                Interaction.Shell(@"C:\Windows\system32\cmd.exe /c nastran """ + deckPath + "\"", AppWinStyle.NormalFocus, true,-1);
             }
             System.Threading.Thread.Sleep(2000);
             if (TextBox4.Text != "")
             {
-                string exePath = System.IO.Path.GetFullPath(TextBox4.Text);
+                string deckPath = System.IO.Path.GetFullPath(TextBox4.Text);
                 string exeFolder = System.IO.Path.GetDirectoryName(TextBox0.Text);
                 System.IO.Directory.SetCurrentDirectory(exeFolder);
-                Interaction.Shell(@"C:\Windows\system32\cmd.exe /c nastran """ + exePath + "\"", AppWinStyle.NormalFocus, true,-1);
+                Interaction.Shell(@"C:\Windows\system32\cmd.exe /c nastran """ + deckPath + "\"", AppWinStyle.NormalFocus, true,-1);
             }
             System.Threading.Thread.Sleep(2000);
             if (TextBox5.Text != "")
             {
-                string exePath = System.IO.Path.GetFullPath(TextBox5.Text);
+                string deckPath = System.IO.Path.GetFullPath(TextBox5.Text);
                 string exeFolder = System.IO.Path.GetDirectoryName(TextBox0.Text);
                 System.IO.Directory.SetCurrentDirectory(exeFolder);
-                Interaction.Shell(@"C:\Windows\system32\cmd.exe /c nastran """ + exePath + "\"", AppWinStyle.NormalFocus, true, -1);
+                Interaction.Shell(@"C:\Windows\system32\cmd.exe /c nastran """ + deckPath + "\"", AppWinStyle.NormalFocus, true, -1);
             }
             // This is reached only after every non-empty slot's cmd process has exited, since each
             // Shell call waits.
